@@ -43,6 +43,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.bookaccounts.example/user/")> _
+        Public ReadOnly Property HesapSunucusu() As String
+            Get
+                Return CType(Me("HesapSunucusu"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.supplier-feed.example/feed/products.xml")> _
+        Public ReadOnly Property UrunXmlAdresi() As String
+            Get
+                Return CType(Me("UrunXmlAdresi"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

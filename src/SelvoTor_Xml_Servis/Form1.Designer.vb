@@ -38,7 +38,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.UrunBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.UrunBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Urunler = New SelvoTor_Xml_Servis.urunler()
+        Me.Urunler = New ValvoRo.urunler()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
@@ -48,6 +48,7 @@ Partial Class Form1
         Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.UrunBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.UrunDataGridView = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.kargolama_suresi = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -231,7 +232,7 @@ Partial Class Form1
         Me.UrunBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.UrunBindingNavigator.DeleteItem = Nothing
         Me.UrunBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
-        Me.UrunBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2})
+        Me.UrunBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.UrunBindingNavigatorSaveItem})
         Me.UrunBindingNavigator.Location = New System.Drawing.Point(363, 164)
         Me.UrunBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.UrunBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -319,6 +320,14 @@ Partial Class Form1
         '
         Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
         Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'UrunBindingNavigatorSaveItem
+        '
+        Me.UrunBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.UrunBindingNavigatorSaveItem.Image = CType(resources.GetObject("UrunBindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.UrunBindingNavigatorSaveItem.Name = "UrunBindingNavigatorSaveItem"
+        Me.UrunBindingNavigatorSaveItem.Size = New System.Drawing.Size(23, 22)
+        Me.UrunBindingNavigatorSaveItem.Text = "Save Data"
         '
         'UrunDataGridView
         '
@@ -776,6 +785,7 @@ Partial Class Form1
     Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
     Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
     Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents UrunBindingNavigatorSaveItem As ToolStripButton
     Friend WithEvents UrunDataGridView As DataGridView
     Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
     Friend WithEvents Urun_koduTextBox As TextBox

@@ -19,7 +19,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub UrunBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UrunBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UrunBindingNavigatorSaveItem.Click
 
         Me.Validate()
         Me.UrunBindingSource.EndEdit()
@@ -90,9 +90,8 @@ Public Class Form1
         Try
 
             ' This overload of DownloadFile does not overwrite, so an existing file makes it throw
-            ' and the catch asks for the old file to be deleted. The relative target matches
-            ' selvotorxml only while the working directory is the application folder.
-            My.Computer.Network.DownloadFile("https://www.supplier-feed.example/feed/products.xml", "./0d6f78g6ds87.xml")
+            ' and the catch asks for the old file to be deleted.
+            My.Computer.Network.DownloadFile(My.Settings.UrunXmlAdresi, selvotorxml)
 
             MsgBox("indirme tamamlandı")
         Catch ex As Exception
