@@ -32,8 +32,11 @@ Public Class ProductListTests
     Public Sub DownloadWritesTheFeedOnceThenAsksToDeleteTheOldFile()
         Dim enabledByTimer, enabledAfter As Boolean
         Dim downloaded As String = Nothing
+        Dim folder = Environment.CurrentDirectory
         Dim session = Ui.Run(Sub()
                                  Dim main = Open(withBooks:=False)
+                                 ' Started from another folder, the download still goes to the program's own.
+                                 Environment.CurrentDirectory = Path.GetTempPath()
                                  Ui.Tick(main.Timer2)
                                  enabledByTimer = main.Button1.Enabled
                                  main.Button1.PerformClick()
@@ -42,6 +45,7 @@ Public Class ProductListTests
                                  Ui.Tick(main.Timer2)
                                  main.Button1.PerformClick()
                              End Sub)
+        Environment.CurrentDirectory = folder
         Assert.True(enabledByTimer)
         Assert.False(enabledAfter)
         Assert.Contains("<urun_adi>Tutunamayanlar</urun_adi>", downloaded)

@@ -26,7 +26,19 @@ Friend Class Ui
                 Dim answerer As New System.Windows.Forms.Timer() With {.Interval = 50}
                 AddHandler answerer.Tick, AddressOf ui.AnswerMessageBoxes
                 answerer.Start()
+                ' A body that never ends (a window left open under Application.Run) fails, and ends.
+                Dim deadline As New System.Windows.Forms.Timer() With {.Interval = 30000}
+                AddHandler deadline.Tick, Sub()
+                                              deadline.Stop()
+                                              ui.failure = If(ui.failure, New TimeoutException("the UI thread did not finish"))
+                                              For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                  form.Dispose()
+                                              Next
+                                              Application.ExitThread()
+                                          End Sub
+                deadline.Start()
                 ui.Guard(Sub() body(ui))
+                deadline.Dispose()
                 answerer.Dispose()
                 For Each form In Application.OpenForms.Cast(Of Form)().ToList()
                     form.Dispose()

@@ -11,10 +11,9 @@ server=$!
 trap 'kill $server' EXIT
 sleep 1
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-cd tests/bin/Release/net48
 export MONO_IOMAP=all
 set +e
-xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" AppTests.dll -parallel none -noshadow | tee /tmp/xunit-summary.$$
+xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Release/net48/AppTests.dll -parallel none -noshadow | tee /tmp/xunit-summary.$$
 status=${PIPESTATUS[0]}
 set -e
 awk '/Total: /{gsub(",", ""); for (i = 1; i < NF; i++) v[$i] = $(i + 1); print v["Total:"] - v["Failed:"] - v["Errors:"] - v["Skipped:"] " passed, " v["Failed:"] + v["Errors:"] " failed, " v["Skipped:"] " skipped"}' /tmp/xunit-summary.$$
