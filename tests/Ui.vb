@@ -23,6 +23,11 @@ Friend Class Ui
         Dim ui As New Ui(answers)
         Dim thread As New Thread(
             Sub()
+                Dim disposeForms = Sub()
+                                       For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           form.Dispose()
+                                       Next
+                                   End Sub
                 Dim answerer As New System.Windows.Forms.Timer() With {.Interval = 50}
                 AddHandler answerer.Tick, AddressOf ui.AnswerMessageBoxes
                 answerer.Start()
@@ -31,18 +36,14 @@ Friend Class Ui
                 AddHandler deadline.Tick, Sub()
                                               deadline.Stop()
                                               ui.failure = If(ui.failure, New TimeoutException("the UI thread did not finish"))
-                                              For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                  form.Dispose()
-                                              Next
+                                              disposeForms()
                                               Application.ExitThread()
                                           End Sub
                 deadline.Start()
                 ui.Guard(Sub() body(ui))
                 deadline.Dispose()
                 answerer.Dispose()
-                For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-                    form.Dispose()
-                Next
+                disposeForms()
                 My.MyProject.Forms.Form1 = Nothing
                 My.MyProject.Forms.Form2 = Nothing
                 My.MyProject.Forms.Form3 = Nothing
