@@ -52,31 +52,20 @@ Public Class ProductListTests
         Assert.Equal({"Oku butonuna tıklayınız.", "indirme tamamlandı", "Eski Dosyayı Siliniz."}, session.Messages)
     End Sub
 
-    <Fact>
-    Public Sub LoadFillsTheGridWithTheFileOnce()
+    ' The file's books, or none where there is no file; either way the list loads once.
+    <Theory>
+    <InlineData(True, 3)>
+    <InlineData(False, 0)>
+    Public Sub LoadFillsTheGridWithTheFileOnce(withBooks As Boolean, expectedRows As Integer)
         Dim rows As Integer
         Dim loadEnabled As Boolean
         Ui.Run(Sub()
-                   Dim main = Open()
+                   Dim main = Open(withBooks)
                    main.Button3.PerformClick()
                    rows = main.UrunDataGridView.Rows.Count
                    loadEnabled = main.Button3.Enabled
                End Sub)
-        Assert.Equal(3, rows)
-        Assert.False(loadEnabled)
-    End Sub
-
-    <Fact>
-    Public Sub LoadWithoutAFileLeavesTheGridEmpty()
-        Dim rows As Integer
-        Dim loadEnabled As Boolean
-        Ui.Run(Sub()
-                   Dim main = Open(withBooks:=False)
-                   main.Button3.PerformClick()
-                   rows = main.UrunDataGridView.Rows.Count
-                   loadEnabled = main.Button3.Enabled
-               End Sub)
-        Assert.Equal(0, rows)
+        Assert.Equal(expectedRows, rows)
         Assert.False(loadEnabled)
     End Sub
 
