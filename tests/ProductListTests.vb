@@ -78,6 +78,7 @@ Public Class ProductListTests
         Ui.Run(Sub()
                    Dim main = Open()
                    main.Button3.PerformClick()
+                   main.BindingNavigatorMoveLastItem.PerformClick()
                    If box = 2 Then main.RichTextBox2.Text = typed Else main.RichTextBox3.Text = typed
                    For Each row As DataGridViewRow In main.UrunDataGridView.Rows
                        names.Add(CStr(row.Cells(main.DataGridViewTextBoxColumn3.Index).Value))

@@ -53,6 +53,8 @@ Public Class Form1
         Try
             ' Doubling single quotes keeps a typed apostrophe inside the LIKE literal; any
             ' expression the filter still rejects falls to the catch.
+            ' Mono keeps the old position past the end of the filtered list; start from the first book.
+            UrunBindingSource.MoveFirst()
             UrunBindingSource.Filter = "[urun_kodu] like '%" & RichTextBox2.Text.Replace("'", "''") & "%'"
 
         Catch
@@ -63,6 +65,7 @@ Public Class Form1
 
     Private Sub RichTextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox3.TextChanged
         Try
+            UrunBindingSource.MoveFirst()
             UrunBindingSource.Filter = "[urun_adi] like '%" & RichTextBox3.Text.Replace("'", "''") & "%'"
         Catch
             MsgBox("Beklenmeyen Bir Hata Oluştu...")
