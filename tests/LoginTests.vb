@@ -21,10 +21,12 @@ Public Class LoginTests
         Assert.Equal({"Oku butonuna tıklayınız."}, session.Messages)
     End Sub
 
-    ' A wrong password for a known user, and a user the server doesn't know.
+    ' A wrong password for a known user, a user the server doesn't know, and a name whose
+    ' path characters would lead to another user's password file.
     <Theory>
     <InlineData("demo", "kitap12")>
     <InlineData("yok", "kitap123")>
+    <InlineData("x/../demo", "kitap123")>
     Public Sub WrongLoginKeepsTheLoginForm(name As String, password As String)
         Dim session = SignIn(name, password)
         Assert.True(loginVisible)

@@ -46,7 +46,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.bookaccounts.example/user/")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.bookaccounts.example/user/")> _
         Public ReadOnly Property HesapSunucusu() As String
             Get
                 Return CType(Me("HesapSunucusu"), String)
