@@ -104,7 +104,7 @@ Public Class ProductListTests
                    Dim main = Open()
                    main.Button3.PerformClick()
                    main.BindingNavigatorMoveNextItem.PerformClick()
-                   second = String.Join("|", main.Urun_koduTextBox.Text, main.Urun_adiTextBox.Text, main.Resim10TextBox.Text)
+                   second = String.Join("|", main.Urun_koduTextBox.Text, main.Urun_adiTextBox.Text, main.AdresTextBox.Text)
                    main.BindingNavigatorMoveLastItem.PerformClick()
                    last = main.BindingNavigatorPositionItem.Text & " " & main.BindingNavigatorCountItem.Text & " " & main.Urun_koduTextBox.Text
                End Sub)
@@ -117,7 +117,7 @@ Public Class ProductListTests
     Public Sub GitIgnoresALinkThatIsNotAWebAddress()
         Ui.Run(Sub()
                    Dim main = Open(withBooks:=False)
-                   main.Resim10TextBox.Text = "kitap-linki-yok"
+                   main.AdresTextBox.Text = "kitap-linki-yok"
                    main.Button2.PerformClick()
                End Sub)
     End Sub

@@ -34,7 +34,7 @@ Partial Class Form1
         Dim Resim7Label As System.Windows.Forms.Label
         Dim Resim8Label As System.Windows.Forms.Label
         Dim Resim9Label As System.Windows.Forms.Label
-        Dim Resim10Label As System.Windows.Forms.Label
+        Dim AdresLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.UrunBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.UrunBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -81,7 +81,7 @@ Partial Class Form1
         Me.Resim7TextBox = New System.Windows.Forms.TextBox()
         Me.Resim8TextBox = New System.Windows.Forms.TextBox()
         Me.Resim9TextBox = New System.Windows.Forms.TextBox()
-        Me.Resim10TextBox = New System.Windows.Forms.TextBox()
+        Me.AdresTextBox = New System.Windows.Forms.TextBox()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
@@ -108,7 +108,7 @@ Partial Class Form1
         Resim7Label = New System.Windows.Forms.Label()
         Resim8Label = New System.Windows.Forms.Label()
         Resim9Label = New System.Windows.Forms.Label()
-        Resim10Label = New System.Windows.Forms.Label()
+        AdresLabel = New System.Windows.Forms.Label()
         CType(Me.UrunBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UrunBindingNavigator.SuspendLayout()
         CType(Me.UrunBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -216,14 +216,14 @@ Partial Class Form1
         Resim9Label.Text = "resim9:"
         Resim9Label.Visible = False
         '
-        'Resim10Label
+        'AdresLabel
         '
-        Resim10Label.AutoSize = True
-        Resim10Label.Location = New System.Drawing.Point(6, 71)
-        Resim10Label.Name = "Resim10Label"
-        Resim10Label.Size = New System.Drawing.Size(33, 13)
-        Resim10Label.TabIndex = 56
-        Resim10Label.Text = "Link :"
+        AdresLabel.AutoSize = True
+        AdresLabel.Location = New System.Drawing.Point(6, 71)
+        AdresLabel.Name = "AdresLabel"
+        AdresLabel.Size = New System.Drawing.Size(33, 13)
+        AdresLabel.TabIndex = 56
+        AdresLabel.Text = "Link :"
         '
         'UrunBindingNavigator
         '
@@ -602,13 +602,13 @@ Partial Class Form1
         Me.Resim9TextBox.TabIndex = 55
         Me.Resim9TextBox.Visible = False
         '
-        'Resim10TextBox
+        'AdresTextBox
         '
-        Me.Resim10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UrunBindingSource, "adres", True))
-        Me.Resim10TextBox.Location = New System.Drawing.Point(62, 68)
-        Me.Resim10TextBox.Name = "Resim10TextBox"
-        Me.Resim10TextBox.Size = New System.Drawing.Size(194, 20)
-        Me.Resim10TextBox.TabIndex = 57
+        Me.AdresTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UrunBindingSource, "adres", True))
+        Me.AdresTextBox.Location = New System.Drawing.Point(62, 68)
+        Me.AdresTextBox.Name = "AdresTextBox"
+        Me.AdresTextBox.Size = New System.Drawing.Size(194, 20)
+        Me.AdresTextBox.TabIndex = 57
         '
         'RichTextBox2
         '
@@ -698,9 +698,9 @@ Partial Class Form1
         Me.GroupBox2.Controls.Add(Me.Urun_koduTextBox)
         Me.GroupBox2.Controls.Add(Urun_koduLabel)
         Me.GroupBox2.Controls.Add(Urun_adiLabel)
-        Me.GroupBox2.Controls.Add(Resim10Label)
+        Me.GroupBox2.Controls.Add(AdresLabel)
         Me.GroupBox2.Controls.Add(Me.Urun_adiTextBox)
-        Me.GroupBox2.Controls.Add(Me.Resim10TextBox)
+        Me.GroupBox2.Controls.Add(Me.AdresTextBox)
         Me.GroupBox2.Location = New System.Drawing.Point(321, 201)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(309, 100)
@@ -798,7 +798,7 @@ Partial Class Form1
     Friend WithEvents Resim7TextBox As TextBox
     Friend WithEvents Resim8TextBox As TextBox
     Friend WithEvents Resim9TextBox As TextBox
-    Friend WithEvents Resim10TextBox As TextBox
+    Friend WithEvents AdresTextBox As TextBox
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog

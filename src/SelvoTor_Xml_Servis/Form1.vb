@@ -122,8 +122,8 @@ Public Class Form1
         Dim link As Uri = Nothing
         ' Only absolute http or https links reach Process.Start; anything else is ignored without
         ' a message.
-        If Uri.TryCreate(Resim10TextBox.Text, UriKind.Absolute, link) AndAlso (link.Scheme = Uri.UriSchemeHttp OrElse link.Scheme = Uri.UriSchemeHttps) Then
-            System.Diagnostics.Process.Start(Resim10TextBox.Text)
+        If Uri.TryCreate(AdresTextBox.Text, UriKind.Absolute, link) AndAlso (link.Scheme = Uri.UriSchemeHttp OrElse link.Scheme = Uri.UriSchemeHttps) Then
+            System.Diagnostics.Process.Start(AdresTextBox.Text)
         End If
 
     End Sub
